@@ -36,6 +36,7 @@ Public Class MainForm
     End Sub
 
     Private Sub FormClosing_(e As Object, o As FormClosingEventArgs) Handles Me.FormClosing
+        RemoveHandler Me.FormClosing, AddressOf FormClosing_
         Application.Exit()
     End Sub
 
@@ -58,7 +59,7 @@ Public Class MainForm
         first.Start()
         Try
             Dim jss As New JavaScriptSerializer()
-            Dim gelen_data As String = firstform.ReadStringFromURL16("https://servers.example/servers/list.json", 5000)
+            Dim gelen_data As String = firstform.ReadStringFromURL16(My.Settings.ServerListUrl, 5000)
             ServerList = jss.Deserialize(Of Object)(gelen_data)
         Catch ex As Exception
             MsgBox("Serv load error.")
@@ -181,7 +182,7 @@ Public Class MainForm
             My.Settings.language = dilno.Text
             My.Settings.Save()
             Try
-                firstform.ReadStringFromURL16("https://api.example/onayA/language_git.php?hwid=" & firstform.hwid & "&dil=" & My.Settings.language, 10000)
+                firstform.ReadStringFromURL16(My.Settings.ApiUrl & "language_git.php?hwid=" & firstform.hwid & "&dil=" & My.Settings.language, 10000)
             Catch ex As Exception
 
             End Try
@@ -391,7 +392,7 @@ Public Class MainForm
     End Sub
 
     Private Sub servers_refresh(ByVal e As Integer)
-        Dim serverscount = ServerList("game").length
+        Dim serverscount = CType(ServerList("game"), ICollection).Count
         Try
             If pagination_getinfo = False Then
                 pagination_getinfo = True

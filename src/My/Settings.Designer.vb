@@ -66,6 +66,24 @@ Namespace My
                 Me("ShowIP") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://servers.example/servers/list.json")>  _
+        Public ReadOnly Property ServerListUrl() As String
+            Get
+                Return CType(Me("ServerListUrl"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.example/onayA/")>  _
+        Public ReadOnly Property ApiUrl() As String
+            Get
+                Return CType(Me("ApiUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
