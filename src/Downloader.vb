@@ -1,13 +1,12 @@
 Module Downloader
     Public IsDownloading As Boolean = False
     Function EncodeBase64(ByVal text As String) As String
-        ' ASCII turns every non-ASCII character into "?", so decoding cannot restore it.
-        Return Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(text))
+        Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(text))
     End Function
     Function DecodeBase64(ByVal text As String) As String
         ' Throws FormatException when the text is not valid Base64.
         Dim base64EncodedBytes As Byte() = Convert.FromBase64String(text)
-        Return System.Text.Encoding.ASCII.GetString(base64EncodedBytes)
+        Return System.Text.Encoding.UTF8.GetString(base64EncodedBytes)
     End Function
     Public CompletedTitlePrefix As String
     Public ProgressTitlePrefix As String
