@@ -81,9 +81,9 @@ Module Ui
     End Function
 
     ' Raises a control's event as the mouse does, through its On<Event> method.
-    Sub Raise(ByVal control As Control, ByVal name As String, Optional ByVal args As EventArgs = Nothing)
+    Sub Raise(ByVal control As Control, ByVal name As String)
         Dim handler As Reflection.MethodInfo = control.GetType().GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        handler.Invoke(control, {If(args, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+        handler.Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
     ' Clicks a control and lets the timers that the click starts run.

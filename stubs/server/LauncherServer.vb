@@ -20,10 +20,6 @@ Public Class LauncherServer
         loop_.Start()
     End Sub
 
-    Public Sub [Stop]()
-        listener.Close()
-    End Sub
-
     Private Sub Listen()
         While listener.IsListening
             Try
