@@ -13,6 +13,8 @@ Module Downloader
     Public Sub StartDownload(ByVal url As String, ByVal path As String)
         Try
             Dim client As New Net.WebClient
+            ' A failed download leaves an empty or partial file, which Play would take for the game's file.
+            AddHandler client.DownloadFileCompleted, Sub(sender, args) If args.Error IsNot Nothing Then IO.File.Delete(path)
             ' Only this exact, case-sensitive path gets the title-updating handlers; any other
             ' download runs without progress or completion display.
             If path = "C:\Fenravan\TFMClient\Transformice.swf" Then
@@ -27,14 +29,19 @@ Module Downloader
         End Try
     End Sub
     Public Sub OnDownloadCompleted(ByVal sender As Object, ByVal args As System.ComponentModel.AsyncCompletedEventArgs)
-        ' 24-hour time, e.g. "14:05".
-        Form2.Text = "Transformice - " & CompletedTitlePrefix & Date.Now.ToString("HH:mm")
+        If args.Error IsNot Nothing Then
+            Form2.Text = "Transformice - " & args.Error.Message
+        Else
+            ' 24-hour time, e.g. "14:05".
+            Form2.Text = "Transformice - " & CompletedTitlePrefix & Date.Now.ToString("HH:mm")
+        End If
     End Sub
     Public Sub OnDownloadProgressChanged(ByVal sender As Object, ByVal args As System.ComponentModel.ProgressChangedEventArgs)
         Form2.Text = "Transformice - " & ProgressTitlePrefix & args.ProgressPercentage & "%"
     End Sub
     Function FetchText(ByVal url As String) As String
-        Dim client As New Net.WebClient
-        Return client.DownloadString(url)
+        Using client As New Net.WebClient
+            Return client.DownloadString(url)
+        End Using
     End Function
 End Module

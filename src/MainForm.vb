@@ -261,6 +261,10 @@ Public Class MainForm
         language.Text = "العربية"
         bayrak_eg.BackColor = Color.Red
     End Sub
+    Private Sub dil_de_mou(e As Object, o As MouseEventArgs) Handles bayrak_de.MouseMove
+        language.Text = "Deutsch"
+        bayrak_de.BackColor = Color.Red
+    End Sub
     Private Sub dil_ro_mou(e As Object, o As MouseEventArgs) Handles bayrak_ro.MouseMove
         language.Text = "Română"
         bayrak_ro.BackColor = Color.Red
@@ -309,6 +313,7 @@ Public Class MainForm
                 Form2.Show()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -530,6 +535,8 @@ Public Class MainForm
         servers_refresh(0)
         seckey_pagination = 1
         seckey_tfm_servernumber = 1
+        SelectedGameName = tfm1name.Text
+        SelectedSwfPath = svr_uf_1
         refresh_tfm_servers()
         pagination2.Image = My.Resources.pagenormal
         pagination3.Image = My.Resources.pagenormal

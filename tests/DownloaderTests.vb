@@ -24,6 +24,9 @@ Public Class DownloaderTests
                 Assert.Equal("Form2", game.Text)
                 Downloader.StartDownload(Url & "swf/Transformice.swf", "C:\Fenravan\TFMClient\Transformice.swf")
                 Assert.True(WaitFor(Function() game.Text.StartsWith("Transformice - ")))
+                Downloader.StartDownload(Url & "swf/Missing.swf", "C:\Fenravan\TFMClient\Transformice.swf")
+                Assert.True(WaitFor(Function() game.Text.Contains("404")))
+                Assert.False(IO.File.Exists("C:\Fenravan\TFMClient\Transformice.swf"))
             End Sub)
     End Sub
 End Class

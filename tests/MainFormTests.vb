@@ -50,12 +50,14 @@ Public Class MainFormTests
                 Dim form As MainForm = Start()
                 Click(form.sekme2icon)
                 Click(form.pagination2)
+                Click(form.tfm2name)
                 Assert.Equal({"Moon Mice", "Rocket Tails"}, {form.tfm1name.Text, form.tfm2name.Text})
                 Assert.Equal({True, True, False, False, False, False, False, False},
                              {form.Game1Panel.Visible, form.Game2Panel.Visible, form.Game3Panel.Visible, form.Game4Panel.Visible,
                               form.Game5Panel.Visible, form.Game6Panel.Visible, form.Game7Panel.Visible, form.Game8Panel.Visible})
                 Click(form.pagination1)
                 Assert.Equal("Transformice", form.tfm1name.Text)
+                Assert.Equal("Transformice", form.SelectedGameName)
                 Assert.True(form.Game8Panel.Visible)
             End Sub)
     End Sub
