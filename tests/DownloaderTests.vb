@@ -8,8 +8,9 @@ Public Class DownloaderTests
 
     <Fact>
     Sub FetchText_ReturnsTheBodyTheServerSent()
-        Assert.StartsWith("{", Downloader.FetchText(Url & "servers/list.json").Trim())
-        Assert.Contains("""name"": ""Transformice""", Downloader.FetchText(Url & "servers/list.json"))
+        Dim list As String = Downloader.FetchText(Url & "servers/list.json")
+        Assert.StartsWith("{", list.Trim())
+        Assert.Contains("""name"": ""Transformice""", list)
     End Sub
 
     <Fact>
