@@ -35,12 +35,12 @@ Public Class MainForm
         InitializeComponent()
     End Sub
 
-    Private Sub FormClosing_(e As Object, o As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormClosing_(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         RemoveHandler Me.FormClosing, AddressOf FormClosing_
         Application.Exit()
     End Sub
 
-    Private Sub Form_Load(e As Object, o As EventArgs) Handles Me.Load
+    Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Me.TopMost = True
         Me.TopMost = False
@@ -70,24 +70,24 @@ Public Class MainForm
         servers_refresh(0)
     End Sub
 
-    Private Sub button_dc_click(e As Object, o As EventArgs) Handles button_dc.Click
+    Private Sub button_dc_click(sender As Object, e As EventArgs) Handles button_dc.Click
         Diagnostics.Process.Start("https://discordapp.com/invite/INVITE_CODE")
     End Sub
 
-    Private Sub button_web_quavavex_click(e As Object, o As EventArgs) Handles button_web_quavavex.Click
+    Private Sub button_web_quavavex_click(sender As Object, e As EventArgs) Handles button_web_quavavex.Click
         Diagnostics.Process.Start("https://www.site.example")
     End Sub
 
-    Private Sub button_yt_quavavex_click(e As Object, o As EventArgs) Handles button_yt_quavavex.Click
+    Private Sub button_yt_quavavex_click(sender As Object, e As EventArgs) Handles button_yt_quavavex.Click
         System.Diagnostics.Process.Start("https://www.youtube.com/CHANNEL_NAME")
     End Sub
 
-    Private Sub button_yt_fenravan_click(e As Object, o As EventArgs) Handles button_yt_fenravan.Click
+    Private Sub button_yt_fenravan_click(sender As Object, e As EventArgs) Handles button_yt_fenravan.Click
         System.Diagnostics.Process.Start("https://www.youtube.com/channel/CHANNEL_ID")
     End Sub
 
 
-    Private Sub sekmetimer_(e As Object, o As EventArgs) Handles sekmetimer.Tick
+    Private Sub sekmetimer_(sender As Object, e As EventArgs) Handles sekmetimer.Tick
         sekmetimer.Stop()
         sekme1.Visible = False
         sekme2.Visible = False
@@ -113,58 +113,58 @@ Public Class MainForm
         End Select
     End Sub
 
-    Private Sub pharme(e As Object, o As EventArgs) Handles sekme1icon.MouseLeave, sekme2icon.MouseLeave, sekme3icon.MouseLeave, sekme4icon.MouseLeave
+    Private Sub pharme(sender As Object, e As EventArgs) Handles sekme1icon.MouseLeave, sekme2icon.MouseLeave, sekme3icon.MouseLeave, sekme4icon.MouseLeave
         sekmetimer.Start()
         tooltip.Visible = False
 
     End Sub
 
-    Private Sub sekme1_click(e As Object, o As EventArgs) Handles sekme1icon.Click
+    Private Sub sekme1_click(sender As Object, e As EventArgs) Handles sekme1icon.Click
         sekmeno.Text = "1"
         sekmetimer.Start()
     End Sub
-    Private Sub sekme1_mou(e As Object, o As MouseEventArgs) Handles sekme1icon.MouseMove
+    Private Sub sekme1_mou(sender As Object, e As MouseEventArgs) Handles sekme1icon.MouseMove
         sekme1icon.BackColor = Color.FromArgb(46, 70, 72)
         tooltip.Visible = True
         tooltip.Text = Tab1Tooltip
-        tooltip.Location = New Point(sekme1icon.Location.X + o.X, sekme1icon.Location.Y + o.Y + 21)
+        tooltip.Location = New Point(sekme1icon.Location.X + e.X, sekme1icon.Location.Y + e.Y + 21)
     End Sub
 
-    Private Sub sekme2_click(e As Object, o As EventArgs) Handles sekme2icon.Click
+    Private Sub sekme2_click(sender As Object, e As EventArgs) Handles sekme2icon.Click
         sekmeno.Text = "2"
         sekmetimer.Start()
 
     End Sub
-    Private Sub sekme2_mou(e As Object, o As MouseEventArgs) Handles sekme2icon.MouseMove
+    Private Sub sekme2_mou(sender As Object, e As MouseEventArgs) Handles sekme2icon.MouseMove
         sekme2icon.BackColor = Color.FromArgb(46, 70, 72)
         tooltip.Visible = True
         tooltip.Text = Tab2Tooltip
-        tooltip.Location = New Point(sekme2icon.Location.X + o.X, sekme2icon.Location.Y + o.Y + 21)
+        tooltip.Location = New Point(sekme2icon.Location.X + e.X, sekme2icon.Location.Y + e.Y + 21)
     End Sub
 
-    Private Sub sekme3_click(e As Object, o As EventArgs) Handles sekme3icon.Click
+    Private Sub sekme3_click(sender As Object, e As EventArgs) Handles sekme3icon.Click
         sekmeno.Text = "3"
         sekmetimer.Start()
     End Sub
-    Private Sub sekme3_mou(e As Object, o As MouseEventArgs) Handles sekme3icon.MouseMove
+    Private Sub sekme3_mou(sender As Object, e As MouseEventArgs) Handles sekme3icon.MouseMove
         sekme3icon.BackColor = Color.FromArgb(46, 70, 72)
         tooltip.Visible = True
         tooltip.Text = Tab3Tooltip
-        tooltip.Location = New Point(sekme3icon.Location.X + o.X, sekme3icon.Location.Y + o.Y + 21)
+        tooltip.Location = New Point(sekme3icon.Location.X + e.X, sekme3icon.Location.Y + e.Y + 21)
     End Sub
 
-    Private Sub sekme4_click(e As Object, o As EventArgs) Handles sekme4icon.Click
+    Private Sub sekme4_click(sender As Object, e As EventArgs) Handles sekme4icon.Click
         sekmeno.Text = "4"
         sekmetimer.Start()
     End Sub
-    Private Sub sekme4_mou(e As Object, o As MouseEventArgs) Handles sekme4icon.MouseMove
+    Private Sub sekme4_mou(sender As Object, e As MouseEventArgs) Handles sekme4icon.MouseMove
         sekme4icon.BackColor = Color.FromArgb(46, 70, 72)
         tooltip.Visible = True
         tooltip.Text = Tab4Tooltip
-        tooltip.Location = New Point(sekme4icon.Location.X + o.X, sekme4icon.Location.Y + o.Y + 21)
+        tooltip.Location = New Point(sekme4icon.Location.X + e.X, sekme4icon.Location.Y + e.Y + 21)
     End Sub
 
-    Private Sub diltimer_(e As Object, o As EventArgs) Handles diltimer.Tick
+    Private Sub diltimer_(sender As Object, e As EventArgs) Handles diltimer.Tick
         diltimer.Stop()
         bayrak_en.BackColor = Color.White
         bayrak_tr.BackColor = Color.White
@@ -190,103 +190,103 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub dil_en(e As Object, o As EventArgs) Handles bayrak_en.Click
+    Private Sub dil_en(sender As Object, e As EventArgs) Handles bayrak_en.Click
         dilno.Text = "EN"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_tr(e As Object, o As EventArgs) Handles bayrak_tr.Click
+    Private Sub dil_tr(sender As Object, e As EventArgs) Handles bayrak_tr.Click
         dilno.Text = "TR"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_br(e As Object, o As EventArgs) Handles bayrak_br.Click
+    Private Sub dil_br(sender As Object, e As EventArgs) Handles bayrak_br.Click
         dilno.Text = "PT"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_es(e As Object, o As EventArgs) Handles bayrak_es.Click
+    Private Sub dil_es(sender As Object, e As EventArgs) Handles bayrak_es.Click
         dilno.Text = "ES"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_eg(e As Object, o As EventArgs) Handles bayrak_eg.Click
+    Private Sub dil_eg(sender As Object, e As EventArgs) Handles bayrak_eg.Click
         dilno.Text = "AR"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_de(e As Object, o As EventArgs) Handles bayrak_de.Click
+    Private Sub dil_de(sender As Object, e As EventArgs) Handles bayrak_de.Click
         dilno.Text = "DE"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_ro(e As Object, o As EventArgs) Handles bayrak_ro.Click
+    Private Sub dil_ro(sender As Object, e As EventArgs) Handles bayrak_ro.Click
         dilno.Text = "RO"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_fr(e As Object, o As EventArgs) Handles bayrak_fr.Click
+    Private Sub dil_fr(sender As Object, e As EventArgs) Handles bayrak_fr.Click
         dilno.Text = "FR"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_bg(e As Object, o As EventArgs) Handles bayrak_bg.Click
+    Private Sub dil_bg(sender As Object, e As EventArgs) Handles bayrak_bg.Click
         dilno.Text = "BG"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
-    Private Sub dil_ru(e As Object, o As EventArgs) Handles bayrak_ru.Click
+    Private Sub dil_ru(sender As Object, e As EventArgs) Handles bayrak_ru.Click
         dilno.Text = "RU"
         dil_degistirildi = True
         diltimer.Start()
     End Sub
 
-    Private Sub dil_en_mou(e As Object, o As MouseEventArgs) Handles bayrak_en.MouseMove
+    Private Sub dil_en_mou(sender As Object, e As MouseEventArgs) Handles bayrak_en.MouseMove
         language.Text = "English"
         bayrak_en.BackColor = Color.Red
     End Sub
-    Private Sub dil_tr_mou(e As Object, o As MouseEventArgs) Handles bayrak_tr.MouseMove
+    Private Sub dil_tr_mou(sender As Object, e As MouseEventArgs) Handles bayrak_tr.MouseMove
         language.Text = "Türkçe"
         bayrak_tr.BackColor = Color.Red
     End Sub
-    Private Sub dil_br_mou(e As Object, o As MouseEventArgs) Handles bayrak_br.MouseMove
+    Private Sub dil_br_mou(sender As Object, e As MouseEventArgs) Handles bayrak_br.MouseMove
         language.Text = "Português"
         bayrak_br.BackColor = Color.Red
     End Sub
-    Private Sub dil_es_mou(e As Object, o As MouseEventArgs) Handles bayrak_es.MouseMove
+    Private Sub dil_es_mou(sender As Object, e As MouseEventArgs) Handles bayrak_es.MouseMove
         language.Text = "Español"
         bayrak_es.BackColor = Color.Red
     End Sub
-    Private Sub dil_eg_mou(e As Object, o As MouseEventArgs) Handles bayrak_eg.MouseMove
+    Private Sub dil_eg_mou(sender As Object, e As MouseEventArgs) Handles bayrak_eg.MouseMove
         language.Text = "العربية"
         bayrak_eg.BackColor = Color.Red
     End Sub
-    Private Sub dil_de_mou(e As Object, o As MouseEventArgs) Handles bayrak_de.MouseMove
+    Private Sub dil_de_mou(sender As Object, e As MouseEventArgs) Handles bayrak_de.MouseMove
         language.Text = "Deutsch"
         bayrak_de.BackColor = Color.Red
     End Sub
-    Private Sub dil_ro_mou(e As Object, o As MouseEventArgs) Handles bayrak_ro.MouseMove
+    Private Sub dil_ro_mou(sender As Object, e As MouseEventArgs) Handles bayrak_ro.MouseMove
         language.Text = "Română"
         bayrak_ro.BackColor = Color.Red
     End Sub
-    Private Sub dil_fr_mou(e As Object, o As MouseEventArgs) Handles bayrak_fr.MouseMove
+    Private Sub dil_fr_mou(sender As Object, e As MouseEventArgs) Handles bayrak_fr.MouseMove
         language.Text = "Français"
         bayrak_fr.BackColor = Color.Red
     End Sub
-    Private Sub dil_bg_mou(e As Object, o As MouseEventArgs) Handles bayrak_bg.MouseMove
+    Private Sub dil_bg_mou(sender As Object, e As MouseEventArgs) Handles bayrak_bg.MouseMove
         language.Text = "Български"
         bayrak_bg.BackColor = Color.Red
     End Sub
-    Private Sub dil_ru_mou(e As Object, o As MouseEventArgs) Handles bayrak_ru.MouseMove
+    Private Sub dil_ru_mou(sender As Object, e As MouseEventArgs) Handles bayrak_ru.MouseMove
         language.Text = "Русский"
         bayrak_ru.BackColor = Color.Red
     End Sub
-    Private Sub dil_out(e As Object, o As EventArgs) Handles bayrak_es.MouseLeave, bayrak_en.MouseLeave, bayrak_br.MouseLeave, bayrak_tr.MouseLeave, bayrak_de.MouseLeave, bayrak_eg.MouseLeave, bayrak_ro.MouseLeave, bayrak_fr.MouseLeave, bayrak_bg.MouseLeave, bayrak_ru.MouseLeave
+    Private Sub dil_out(sender As Object, e As EventArgs) Handles bayrak_es.MouseLeave, bayrak_en.MouseLeave, bayrak_br.MouseLeave, bayrak_tr.MouseLeave, bayrak_de.MouseLeave, bayrak_eg.MouseLeave, bayrak_ro.MouseLeave, bayrak_fr.MouseLeave, bayrak_bg.MouseLeave, bayrak_ru.MouseLeave
         diltimer.Start()
     End Sub
 
 
-    Private Sub playlabel_click(e As Object, o As EventArgs) Handles playlabel.Click
+    Private Sub playlabel_click(sender As Object, e As EventArgs) Handles playlabel.Click
         Try
             If SelectedGameName = "Transformice" Then
                 Form2.Current_Server_loader = "C:\Fenravan\TFMClient\ChargeurTransformice.swf"
@@ -318,41 +318,41 @@ Public Class MainForm
     End Sub
 
     Private play_hover_bool As Boolean = False
-    Private Sub playHover(e As Object, o As MouseEventArgs) Handles playlabel.MouseMove
+    Private Sub playHover(sender As Object, e As MouseEventArgs) Handles playlabel.MouseMove
         If play_hover_bool = True Then
         Else
             playlabel.Image = My.Resources.button_hover
         End If
     End Sub
 
-    Private Sub playOut(e As Object, o As EventArgs) Handles playlabel.MouseLeave
+    Private Sub playOut(sender As Object, e As EventArgs) Handles playlabel.MouseLeave
         If play_hover_bool = True Then
         Else
             playlabel.Image = My.Resources.button
         End If
     End Sub
-    Private Sub playMouseDown(e As Object, o As MouseEventArgs) Handles playlabel.MouseDown
+    Private Sub playMouseDown(sender As Object, e As MouseEventArgs) Handles playlabel.MouseDown
         play_hover_bool = True
         playlabel.Image = My.Resources.button_down
     End Sub
-    Private Sub playMouseUp(e As Object, o As MouseEventArgs) Handles playlabel.MouseUp
+    Private Sub playMouseUp(sender As Object, e As MouseEventArgs) Handles playlabel.MouseUp
         play_hover_bool = False
         playlabel.Image = My.Resources.button
     End Sub
 
 
-    Private Sub exitbutton_click(e As Object, o As EventArgs) Handles exitbutton.Click
+    Private Sub exitbutton_click(sender As Object, e As EventArgs) Handles exitbutton.Click
         Application.Exit()
     End Sub
 
-    Private Sub MouseMove__(e As Object, o As MouseEventArgs) Handles PictureBox4.MouseMove, PictureBox5.MouseMove, title.MouseMove
+    Private Sub MouseMove__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseMove, PictureBox5.MouseMove, title.MouseMove
         If lastpressX = True Then
             Me.Top = (System.Windows.Forms.Cursor.Position.Y - lastpressedY)
             Me.Left = (System.Windows.Forms.Cursor.Position.X - lastpressedX)
         End If
     End Sub
 
-    Private Sub MouseDown__(e As Object, o As MouseEventArgs) Handles PictureBox4.MouseDown, PictureBox5.MouseDown, title.MouseDown
+    Private Sub MouseDown__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseDown, PictureBox5.MouseDown, title.MouseDown
         lastpressX = True
         Me.BringToFront()
         lastpressedX = System.Windows.Forms.Cursor.Position.X - Me.Left
@@ -360,11 +360,11 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub MouseUp__(e As Object, o As MouseEventArgs) Handles PictureBox4.MouseUp, PictureBox5.MouseUp, title.MouseUp
+    Private Sub MouseUp__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseUp, PictureBox5.MouseUp, title.MouseUp
         lastpressX = False
     End Sub
 
-    Private Sub show_ip_click(e As Object, o As EventArgs) Handles checkbox_show_ip.Click
+    Private Sub show_ip_click(sender As Object, e As EventArgs) Handles checkbox_show_ip.Click
         If My.Settings.ShowIP = True Then
             My.Settings.ShowIP = False
             My.Settings.Save()
@@ -376,27 +376,27 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub translators_click(e As Object, o As EventArgs) Handles thankslabel.Click
+    Private Sub translators_click(sender As Object, e As EventArgs) Handles thankslabel.Click
         MsgBox("Thanks to everyone who provides translations for other languages!" & vbCrLf & "PT/BR" & vbTab & "-" & vbTab & "Ana, Bruno" & vbCrLf & "ES" & vbTab & "-" & vbTab & "Carlos, Diego" & vbCrLf & "AR" & vbTab & "-" & vbTab & "Elias" & vbCrLf & "RO" & vbTab & "-" & vbTab & "Florin" & vbCrLf & "FR" & vbTab & "-" & vbTab & "Gilles, Henri" & vbCrLf & "BG" & vbTab & "-" & vbTab & "?" & vbCrLf & "RU" & vbTab & "-" & vbTab & "Ivan, Oleg", MsgBoxStyle.Information, "Thanks")
     End Sub
 
-    Private Sub exitbutton_mouseover(e As Object, o As MouseEventArgs) Handles exitbutton.MouseMove
+    Private Sub exitbutton_mouseover(sender As Object, e As MouseEventArgs) Handles exitbutton.MouseMove
         exitbutton.Image = My.Resources.btn_cls_hover
     End Sub
 
-    Private Sub exitbutton_mouseout(e As Object, o As EventArgs) Handles exitbutton.MouseLeave
+    Private Sub exitbutton_mouseout(sender As Object, e As EventArgs) Handles exitbutton.MouseLeave
         exitbutton.Image = My.Resources.btn_cls
     End Sub
 
 
-    Private Sub first_timer(e As Object, o As EventArgs) Handles first.Tick
+    Private Sub first_timer(sender As Object, e As EventArgs) Handles first.Tick
         first.Stop()
         sekmetimer.Start()
         dilno.Text = My.Settings.language
         diltimer.Start()
     End Sub
 
-    Private Sub servers_refresh(ByVal e As Integer)
+    Private Sub servers_refresh(ByVal offset As Integer)
         Dim serverscount = CType(ServerList("game"), ICollection).Count
         Try
             If pagination_getinfo = False Then
@@ -421,7 +421,7 @@ Public Class MainForm
 
 
 
-            If e = 0 Then
+            If offset = 0 Then
                 tfm1image.Image = My.Resources.game01
                 tfm2image.Image = My.Resources.game02
                 tfm3image.Image = My.Resources.game03
@@ -430,7 +430,7 @@ Public Class MainForm
                 tfm6image.Image = My.Resources.game06
                 tfm7image.Image = My.Resources.game07
                 tfm8image.Image = My.Resources.game08
-            ElseIf e = 8 Then
+            ElseIf offset = 8 Then
                 tfm1image.Image = My.Resources.game09
                 tfm2image.Image = My.Resources.game10
                 tfm3image.Image = My.Resources.game11
@@ -439,7 +439,7 @@ Public Class MainForm
                 tfm6image.Image = My.Resources.game14
                 tfm7image.Image = My.Resources.game15
                 tfm8image.Image = My.Resources.game16
-            ElseIf e = 16 Then
+            ElseIf offset = 16 Then
                 tfm1image.Image = My.Resources.game17
                 tfm2image.Image = My.Resources.game18
                 tfm3image.Image = My.Resources.game19
@@ -449,36 +449,36 @@ Public Class MainForm
                 tfm7image.Image = My.Resources.game23
                 tfm8image.Image = My.Resources.game24
             End If
-            tfm1name.Text = ServerList("game")(e)("name")
-            tfm1domain.Text = ServerList("game")(e)("domain")
-            svr_uf_1 = ServerList("game")(e)("swfUrl")
-            tfm2name.Text = ServerList("game")(e + 1)("name")
-            tfm2domain.Text = ServerList("game")(e + 1)("domain")
-            svr_uf_2 = ServerList("game")(e + 1)("swfUrl")
+            tfm1name.Text = ServerList("game")(offset)("name")
+            tfm1domain.Text = ServerList("game")(offset)("domain")
+            svr_uf_1 = ServerList("game")(offset)("swfUrl")
+            tfm2name.Text = ServerList("game")(offset + 1)("name")
+            tfm2domain.Text = ServerList("game")(offset + 1)("domain")
+            svr_uf_2 = ServerList("game")(offset + 1)("swfUrl")
 
-            tfm3name.Text = ServerList("game")(e + 2)("name")
-            tfm3domain.Text = ServerList("game")(e + 2)("domain")
-            svr_uf_3 = ServerList("game")(e + 2)("swfUrl")
+            tfm3name.Text = ServerList("game")(offset + 2)("name")
+            tfm3domain.Text = ServerList("game")(offset + 2)("domain")
+            svr_uf_3 = ServerList("game")(offset + 2)("swfUrl")
 
-            tfm4name.Text = ServerList("game")(e + 3)("name")
-            tfm4domain.Text = ServerList("game")(e + 3)("domain")
-            svr_uf_4 = ServerList("game")(e + 3)("swfUrl")
+            tfm4name.Text = ServerList("game")(offset + 3)("name")
+            tfm4domain.Text = ServerList("game")(offset + 3)("domain")
+            svr_uf_4 = ServerList("game")(offset + 3)("swfUrl")
 
-            tfm5name.Text = ServerList("game")(e + 4)("name")
-            tfm5domain.Text = ServerList("game")(e + 4)("domain")
-            svr_uf_5 = ServerList("game")(e + 4)("swfUrl")
+            tfm5name.Text = ServerList("game")(offset + 4)("name")
+            tfm5domain.Text = ServerList("game")(offset + 4)("domain")
+            svr_uf_5 = ServerList("game")(offset + 4)("swfUrl")
 
-            tfm6name.Text = ServerList("game")(e + 5)("name")
-            tfm6domain.Text = ServerList("game")(e + 5)("domain")
-            svr_uf_6 = ServerList("game")(e + 5)("swfUrl")
+            tfm6name.Text = ServerList("game")(offset + 5)("name")
+            tfm6domain.Text = ServerList("game")(offset + 5)("domain")
+            svr_uf_6 = ServerList("game")(offset + 5)("swfUrl")
 
-            tfm7name.Text = ServerList("game")(e + 6)("name")
-            tfm7domain.Text = ServerList("game")(e + 6)("domain")
-            svr_uf_7 = ServerList("game")(e + 6)("swfUrl")
+            tfm7name.Text = ServerList("game")(offset + 6)("name")
+            tfm7domain.Text = ServerList("game")(offset + 6)("domain")
+            svr_uf_7 = ServerList("game")(offset + 6)("swfUrl")
 
-            tfm8name.Text = ServerList("game")(e + 7)("name")
-            tfm8domain.Text = ServerList("game")(e + 7)("domain")
-            svr_uf_8 = ServerList("game")(e + 7)("swfUrl")
+            tfm8name.Text = ServerList("game")(offset + 7)("name")
+            tfm8domain.Text = ServerList("game")(offset + 7)("domain")
+            svr_uf_8 = ServerList("game")(offset + 7)("swfUrl")
             GetTheOrder()
 
         Catch ex As Exception
@@ -531,7 +531,7 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub pagination_0(e As Object, o As EventArgs) Handles pagination1.Click
+    Private Sub pagination_0(sender As Object, e As EventArgs) Handles pagination1.Click
         servers_refresh(0)
         seckey_pagination = 1
         seckey_tfm_servernumber = 1
@@ -541,7 +541,7 @@ Public Class MainForm
         pagination2.Image = My.Resources.pagenormal
         pagination3.Image = My.Resources.pagenormal
     End Sub
-    Private Sub pagination_8(e As Object, o As EventArgs) Handles pagination2.Click
+    Private Sub pagination_8(sender As Object, e As EventArgs) Handles pagination2.Click
         servers_refresh(8)
         seckey_pagination = 2
         seckey_tfm_servernumber = 0
@@ -549,7 +549,7 @@ Public Class MainForm
         pagination1.Image = My.Resources.pagenormal
         pagination3.Image = My.Resources.pagenormal
     End Sub
-    Private Sub pagination_16(e As Object, o As EventArgs) Handles pagination3.Click
+    Private Sub pagination_16(sender As Object, e As EventArgs) Handles pagination3.Click
         servers_refresh(16)
         seckey_pagination = 3
         seckey_tfm_servernumber = 0
@@ -557,14 +557,14 @@ Public Class MainForm
         pagination1.Image = My.Resources.pagenormal
         pagination2.Image = My.Resources.pagenormal
     End Sub
-    Private Sub pagination_mou_1(e As Object, o As MouseEventArgs) Handles pagination1.MouseMove
+    Private Sub pagination_mou_1(sender As Object, e As MouseEventArgs) Handles pagination1.MouseMove
         If seckey_pagination = 1 Then
             pagination1.Image = My.Resources.pagedown
         Else
             pagination1.Image = My.Resources.pagehover
         End If
     End Sub
-    Private Sub pagination_moo_1(e As Object, o As EventArgs) Handles pagination1.MouseLeave
+    Private Sub pagination_moo_1(sender As Object, e As EventArgs) Handles pagination1.MouseLeave
         If seckey_pagination = 1 Then
             pagination1.Image = My.Resources.pagedown
         Else
@@ -572,11 +572,11 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub pagination_mud_1(e As Object, o As MouseEventArgs) Handles pagination1.MouseDown
+    Private Sub pagination_mud_1(sender As Object, e As MouseEventArgs) Handles pagination1.MouseDown
         pagination1.Image = My.Resources.pagedown
     End Sub
 
-    Private Sub pagination_mup_1(e As Object, o As MouseEventArgs) Handles pagination1.MouseUp
+    Private Sub pagination_mup_1(sender As Object, e As MouseEventArgs) Handles pagination1.MouseUp
         If seckey_pagination = 1 Then
             pagination1.Image = My.Resources.pagedown
         Else
@@ -584,48 +584,48 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub pagination_mou_2(e As Object, o As MouseEventArgs) Handles pagination2.MouseMove
+    Private Sub pagination_mou_2(sender As Object, e As MouseEventArgs) Handles pagination2.MouseMove
         If seckey_pagination = 2 Then
             pagination2.Image = My.Resources.pagedown
         Else
             pagination2.Image = My.Resources.pagehover
         End If
     End Sub
-    Private Sub pagination_moo_2(e As Object, o As EventArgs) Handles pagination2.MouseLeave
+    Private Sub pagination_moo_2(sender As Object, e As EventArgs) Handles pagination2.MouseLeave
         If seckey_pagination = 2 Then
             pagination2.Image = My.Resources.pagedown
         Else
             pagination2.Image = My.Resources.pagenormal
         End If
     End Sub
-    Private Sub pagination_mud_2(e As Object, o As MouseEventArgs) Handles pagination2.MouseDown
+    Private Sub pagination_mud_2(sender As Object, e As MouseEventArgs) Handles pagination2.MouseDown
         pagination2.Image = My.Resources.pagedown
     End Sub
-    Private Sub pagination_mup_2(e As Object, o As MouseEventArgs) Handles pagination2.MouseUp
+    Private Sub pagination_mup_2(sender As Object, e As MouseEventArgs) Handles pagination2.MouseUp
         If seckey_pagination = 2 Then
             pagination2.Image = My.Resources.pagedown
         Else
             pagination2.Image = My.Resources.pagenormal
         End If
     End Sub
-    Private Sub pagination_mou_3(e As Object, o As MouseEventArgs) Handles pagination3.MouseMove
+    Private Sub pagination_mou_3(sender As Object, e As MouseEventArgs) Handles pagination3.MouseMove
         If seckey_pagination = 3 Then
             pagination3.Image = My.Resources.pagedown
         Else
             pagination3.Image = My.Resources.pagehover
         End If
     End Sub
-    Private Sub pagination_moo_3(e As Object, o As EventArgs) Handles pagination3.MouseLeave
+    Private Sub pagination_moo_3(sender As Object, e As EventArgs) Handles pagination3.MouseLeave
         If seckey_pagination = 3 Then
             pagination3.Image = My.Resources.pagedown
         Else
             pagination3.Image = My.Resources.pagenormal
         End If
     End Sub
-    Private Sub pagination_mud_3(e As Object, o As MouseEventArgs) Handles pagination3.MouseDown
+    Private Sub pagination_mud_3(sender As Object, e As MouseEventArgs) Handles pagination3.MouseDown
         pagination3.Image = My.Resources.pagedown
     End Sub
-    Private Sub pagination_mup_3(e As Object, o As MouseEventArgs) Handles pagination3.MouseUp
+    Private Sub pagination_mup_3(sender As Object, e As MouseEventArgs) Handles pagination3.MouseUp
         If seckey_pagination = 3 Then
             pagination3.Image = My.Resources.pagedown
         Else
@@ -662,49 +662,49 @@ Public Class MainForm
         End Select
     End Sub
 
-    Private Sub tfm1_on_click(e As Object, o As EventArgs) Handles Game1Panel.Click, tfm1domain.Click, tfm1image.Click, tfm1name.Click
+    Private Sub tfm1_on_click(sender As Object, e As EventArgs) Handles Game1Panel.Click, tfm1domain.Click, tfm1image.Click, tfm1name.Click
         seckey_tfm_servernumber = "1"
         SelectedGameName = tfm1name.Text
         SelectedSwfPath = svr_uf_1
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm2_on_click(e As Object, o As EventArgs) Handles Game2Panel.Click, tfm2domain.Click, tfm2image.Click, tfm2name.Click
+    Private Sub tfm2_on_click(sender As Object, e As EventArgs) Handles Game2Panel.Click, tfm2domain.Click, tfm2image.Click, tfm2name.Click
         seckey_tfm_servernumber = "2"
         SelectedGameName = tfm2name.Text
         SelectedSwfPath = svr_uf_2
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm3_on_click(e As Object, o As EventArgs) Handles Game3Panel.Click, tfm3domain.Click, tfm3image.Click, tfm3name.Click
+    Private Sub tfm3_on_click(sender As Object, e As EventArgs) Handles Game3Panel.Click, tfm3domain.Click, tfm3image.Click, tfm3name.Click
         seckey_tfm_servernumber = "3"
         SelectedGameName = tfm3name.Text
         SelectedSwfPath = svr_uf_3
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm4_on_click(e As Object, o As EventArgs) Handles Game4Panel.Click, tfm4domain.Click, tfm4image.Click, tfm4name.Click
+    Private Sub tfm4_on_click(sender As Object, e As EventArgs) Handles Game4Panel.Click, tfm4domain.Click, tfm4image.Click, tfm4name.Click
         seckey_tfm_servernumber = "4"
         SelectedGameName = tfm4name.Text
         SelectedSwfPath = svr_uf_4
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm5_on_click(e As Object, o As EventArgs) Handles Game5Panel.Click, tfm5domain.Click, tfm5image.Click, tfm5name.Click
+    Private Sub tfm5_on_click(sender As Object, e As EventArgs) Handles Game5Panel.Click, tfm5domain.Click, tfm5image.Click, tfm5name.Click
         seckey_tfm_servernumber = "5"
         SelectedGameName = tfm5name.Text
         SelectedSwfPath = svr_uf_5
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm6_on_click(e As Object, o As EventArgs) Handles Game6Panel.Click, tfm6domain.Click, tfm6image.Click, tfm6name.Click
+    Private Sub tfm6_on_click(sender As Object, e As EventArgs) Handles Game6Panel.Click, tfm6domain.Click, tfm6image.Click, tfm6name.Click
         seckey_tfm_servernumber = "6"
         SelectedGameName = tfm6name.Text
         SelectedSwfPath = svr_uf_6
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm7_on_click(e As Object, o As EventArgs) Handles Game7Panel.Click, tfm7domain.Click, tfm7image.Click, tfm7name.Click
+    Private Sub tfm7_on_click(sender As Object, e As EventArgs) Handles Game7Panel.Click, tfm7domain.Click, tfm7image.Click, tfm7name.Click
         seckey_tfm_servernumber = "7"
         SelectedGameName = tfm7name.Text
         SelectedSwfPath = svr_uf_7
         refresh_tfm_servers()
     End Sub
-    Private Sub tfm8_on_click(e As Object, o As EventArgs) Handles Game8Panel.Click, tfm8domain.Click, tfm8image.Click, tfm8name.Click
+    Private Sub tfm8_on_click(sender As Object, e As EventArgs) Handles Game8Panel.Click, tfm8domain.Click, tfm8image.Click, tfm8name.Click
         seckey_tfm_servernumber = "8"
         SelectedGameName = tfm8name.Text
         SelectedSwfPath = svr_uf_8
@@ -712,33 +712,33 @@ Public Class MainForm
     End Sub
 
 
-    Private Sub tfm1_mou(e As Object, o As MouseEventArgs) Handles Game1Panel.MouseMove, tfm1domain.MouseMove, tfm1image.MouseMove, tfm1name.MouseMove
+    Private Sub tfm1_mou(sender As Object, e As MouseEventArgs) Handles Game1Panel.MouseMove, tfm1domain.MouseMove, tfm1image.MouseMove, tfm1name.MouseMove
         Game1Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm2_mou(e As Object, o As MouseEventArgs) Handles Game2Panel.MouseMove, tfm2domain.MouseMove, tfm2image.MouseMove, tfm2name.MouseMove
+    Private Sub tfm2_mou(sender As Object, e As MouseEventArgs) Handles Game2Panel.MouseMove, tfm2domain.MouseMove, tfm2image.MouseMove, tfm2name.MouseMove
         Game2Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm3_mou(e As Object, o As MouseEventArgs) Handles Game3Panel.MouseMove, tfm3domain.MouseMove, tfm3image.MouseMove, tfm3name.MouseMove
+    Private Sub tfm3_mou(sender As Object, e As MouseEventArgs) Handles Game3Panel.MouseMove, tfm3domain.MouseMove, tfm3image.MouseMove, tfm3name.MouseMove
         Game3Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm4_mou(e As Object, o As MouseEventArgs) Handles Game4Panel.MouseMove, tfm4domain.MouseMove, tfm4image.MouseMove, tfm4name.MouseMove
+    Private Sub tfm4_mou(sender As Object, e As MouseEventArgs) Handles Game4Panel.MouseMove, tfm4domain.MouseMove, tfm4image.MouseMove, tfm4name.MouseMove
         Game4Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm5_mou(e As Object, o As MouseEventArgs) Handles Game5Panel.MouseMove, tfm5domain.MouseMove, tfm5image.MouseMove, tfm5name.MouseMove
+    Private Sub tfm5_mou(sender As Object, e As MouseEventArgs) Handles Game5Panel.MouseMove, tfm5domain.MouseMove, tfm5image.MouseMove, tfm5name.MouseMove
         Game5Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm6_mou(e As Object, o As MouseEventArgs) Handles Game6Panel.MouseMove, tfm6domain.MouseMove, tfm6image.MouseMove, tfm6name.MouseMove
+    Private Sub tfm6_mou(sender As Object, e As MouseEventArgs) Handles Game6Panel.MouseMove, tfm6domain.MouseMove, tfm6image.MouseMove, tfm6name.MouseMove
         Game6Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm7_mou(e As Object, o As MouseEventArgs) Handles Game7Panel.MouseMove, tfm7domain.MouseMove, tfm7image.MouseMove, tfm7name.MouseMove
+    Private Sub tfm7_mou(sender As Object, e As MouseEventArgs) Handles Game7Panel.MouseMove, tfm7domain.MouseMove, tfm7image.MouseMove, tfm7name.MouseMove
         Game7Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
-    Private Sub tfm8_mou(e As Object, o As MouseEventArgs) Handles Game8Panel.MouseMove, tfm8domain.MouseMove, tfm8image.MouseMove, tfm8name.MouseMove
+    Private Sub tfm8_mou(sender As Object, e As MouseEventArgs) Handles Game8Panel.MouseMove, tfm8domain.MouseMove, tfm8image.MouseMove, tfm8name.MouseMove
         Game8Panel.BackColor = Color.FromArgb(50, 87, 102)
     End Sub
 
 
-    Private Sub tfms_mouleave(e As Object, o As EventArgs) Handles Game1Panel.MouseLeave, tfm1domain.MouseLeave, tfm1image.MouseLeave, tfm1name.MouseLeave, Game2Panel.MouseLeave, tfm2domain.MouseLeave, tfm2image.MouseLeave, tfm2name.MouseLeave, Game3Panel.MouseLeave, tfm3domain.MouseLeave, tfm3image.MouseLeave, tfm3name.MouseLeave, Game4Panel.MouseLeave, tfm4domain.MouseLeave, tfm4image.MouseLeave, tfm4name.MouseLeave, Game5Panel.MouseLeave, tfm5domain.MouseLeave, tfm5image.MouseLeave, tfm5name.MouseLeave, Game6Panel.MouseLeave, tfm6domain.MouseLeave, tfm6image.MouseLeave, tfm6name.MouseLeave, Game7Panel.MouseLeave, tfm7domain.MouseLeave, tfm7image.MouseLeave, tfm7name.MouseLeave, Game8Panel.MouseLeave, tfm8domain.MouseLeave, tfm8image.MouseLeave, tfm8name.MouseLeave
+    Private Sub tfms_mouleave(sender As Object, e As EventArgs) Handles Game1Panel.MouseLeave, tfm1domain.MouseLeave, tfm1image.MouseLeave, tfm1name.MouseLeave, Game2Panel.MouseLeave, tfm2domain.MouseLeave, tfm2image.MouseLeave, tfm2name.MouseLeave, Game3Panel.MouseLeave, tfm3domain.MouseLeave, tfm3image.MouseLeave, tfm3name.MouseLeave, Game4Panel.MouseLeave, tfm4domain.MouseLeave, tfm4image.MouseLeave, tfm4name.MouseLeave, Game5Panel.MouseLeave, tfm5domain.MouseLeave, tfm5image.MouseLeave, tfm5name.MouseLeave, Game6Panel.MouseLeave, tfm6domain.MouseLeave, tfm6image.MouseLeave, tfm6name.MouseLeave, Game7Panel.MouseLeave, tfm7domain.MouseLeave, tfm7image.MouseLeave, tfm7name.MouseLeave, Game8Panel.MouseLeave, tfm8domain.MouseLeave, tfm8image.MouseLeave, tfm8name.MouseLeave
         refresh_tfm_servers()
     End Sub
 
