@@ -3,7 +3,7 @@ Imports System.Web.Script.Serialization
 
 Public Class MainForm
 
-    Dim lastpressX As Boolean
+    Dim dragging As Boolean
     Dim lastpressedX As String
     Dim lastpressedY As String
 
@@ -59,7 +59,7 @@ Public Class MainForm
         first.Start()
         Try
             Dim jss As New JavaScriptSerializer()
-            Dim gelen_data As String = firstform.ReadStringFromURL16(My.Settings.ServerListUrl, 5000)
+            Dim gelen_data As String = firstform.ReadStringFromURL(My.Settings.ServerListUrl, 5000)
             ServerList = jss.Deserialize(Of Object)(gelen_data)
         Catch ex As Exception
             MsgBox("Serv load error.")
@@ -113,7 +113,7 @@ Public Class MainForm
         End Select
     End Sub
 
-    Private Sub pharme(sender As Object, e As EventArgs) Handles sekme1icon.MouseLeave, sekme2icon.MouseLeave, sekme3icon.MouseLeave, sekme4icon.MouseLeave
+    Private Sub sekmeicon_mouleave(sender As Object, e As EventArgs) Handles sekme1icon.MouseLeave, sekme2icon.MouseLeave, sekme3icon.MouseLeave, sekme4icon.MouseLeave
         sekmetimer.Start()
         tooltip.Visible = False
 
@@ -182,7 +182,7 @@ Public Class MainForm
             My.Settings.language = dilno.Text
             My.Settings.Save()
             Try
-                firstform.ReadStringFromURL16(My.Settings.ApiUrl & "language_git.php?hwid=" & firstform.hwid & "&dil=" & My.Settings.language, 10000)
+                firstform.ReadStringFromURL(My.Settings.ApiUrl & "language_git.php?hwid=" & firstform.hwid & "&dil=" & My.Settings.language, 10000)
             Catch ex As Exception
 
             End Try
@@ -317,26 +317,26 @@ Public Class MainForm
         End Try
     End Sub
 
-    Private play_hover_bool As Boolean = False
+    Private play_pressed As Boolean = False
     Private Sub playHover(sender As Object, e As MouseEventArgs) Handles playlabel.MouseMove
-        If play_hover_bool = True Then
+        If play_pressed = True Then
         Else
             playlabel.Image = My.Resources.button_hover
         End If
     End Sub
 
     Private Sub playOut(sender As Object, e As EventArgs) Handles playlabel.MouseLeave
-        If play_hover_bool = True Then
+        If play_pressed = True Then
         Else
             playlabel.Image = My.Resources.button
         End If
     End Sub
     Private Sub playMouseDown(sender As Object, e As MouseEventArgs) Handles playlabel.MouseDown
-        play_hover_bool = True
+        play_pressed = True
         playlabel.Image = My.Resources.button_down
     End Sub
     Private Sub playMouseUp(sender As Object, e As MouseEventArgs) Handles playlabel.MouseUp
-        play_hover_bool = False
+        play_pressed = False
         playlabel.Image = My.Resources.button
     End Sub
 
@@ -346,14 +346,14 @@ Public Class MainForm
     End Sub
 
     Private Sub MouseMove__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseMove, PictureBox5.MouseMove, title.MouseMove
-        If lastpressX = True Then
+        If dragging = True Then
             Me.Top = (System.Windows.Forms.Cursor.Position.Y - lastpressedY)
             Me.Left = (System.Windows.Forms.Cursor.Position.X - lastpressedX)
         End If
     End Sub
 
     Private Sub MouseDown__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseDown, PictureBox5.MouseDown, title.MouseDown
-        lastpressX = True
+        dragging = True
         Me.BringToFront()
         lastpressedX = System.Windows.Forms.Cursor.Position.X - Me.Left
         lastpressedY = System.Windows.Forms.Cursor.Position.Y - Me.Top
@@ -361,7 +361,7 @@ Public Class MainForm
     End Sub
 
     Private Sub MouseUp__(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseUp, PictureBox5.MouseUp, title.MouseUp
-        lastpressX = False
+        dragging = False
     End Sub
 
     Private Sub show_ip_click(sender As Object, e As EventArgs) Handles checkbox_show_ip.Click
@@ -479,15 +479,15 @@ Public Class MainForm
             tfm8name.Text = ServerList("game")(offset + 7)("name")
             tfm8domain.Text = ServerList("game")(offset + 7)("domain")
             svr_uf_8 = ServerList("game")(offset + 7)("swfUrl")
-            GetTheOrder()
+            hide_null_servers()
 
         Catch ex As Exception
-            GetTheOrder()
+            hide_null_servers()
             Exit Sub
         End Try
     End Sub
 
-    Private Sub GetTheOrder()
+    Private Sub hide_null_servers()
         If tfm1name.Text = "NULL" Then
             Game1Panel.Visible = False
             SelectedGameName = ""

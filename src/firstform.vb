@@ -1,7 +1,7 @@
 Module firstform
     Public hwid As String = Environment.MachineName
 
-    Function ReadStringFromURL16(ByVal url As String, ByVal timeout As Integer) As String
+    Function ReadStringFromURL(ByVal url As String, ByVal timeout As Integer) As String
         Dim request As Net.HttpWebRequest = Net.WebRequest.Create(url)
         request.Timeout = timeout
         request.ReadWriteTimeout = timeout
