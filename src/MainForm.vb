@@ -4,8 +4,8 @@ Imports System.Web.Script.Serialization
 Public Class MainForm
 
     Dim dragging As Boolean
-    Dim lastpressedX As String
-    Dim lastpressedY As String
+    Dim lastpressedX As Integer
+    Dim lastpressedY As Integer
 
     Dim dil_degistirildi As Boolean = False
 
@@ -663,49 +663,49 @@ Public Class MainForm
     End Sub
 
     Private Sub tfm1_on_click(sender As Object, e As EventArgs) Handles Game1Panel.Click, tfm1domain.Click, tfm1image.Click, tfm1name.Click
-        seckey_tfm_servernumber = "1"
+        seckey_tfm_servernumber = 1
         SelectedGameName = tfm1name.Text
         SelectedSwfPath = svr_uf_1
         refresh_tfm_servers()
     End Sub
     Private Sub tfm2_on_click(sender As Object, e As EventArgs) Handles Game2Panel.Click, tfm2domain.Click, tfm2image.Click, tfm2name.Click
-        seckey_tfm_servernumber = "2"
+        seckey_tfm_servernumber = 2
         SelectedGameName = tfm2name.Text
         SelectedSwfPath = svr_uf_2
         refresh_tfm_servers()
     End Sub
     Private Sub tfm3_on_click(sender As Object, e As EventArgs) Handles Game3Panel.Click, tfm3domain.Click, tfm3image.Click, tfm3name.Click
-        seckey_tfm_servernumber = "3"
+        seckey_tfm_servernumber = 3
         SelectedGameName = tfm3name.Text
         SelectedSwfPath = svr_uf_3
         refresh_tfm_servers()
     End Sub
     Private Sub tfm4_on_click(sender As Object, e As EventArgs) Handles Game4Panel.Click, tfm4domain.Click, tfm4image.Click, tfm4name.Click
-        seckey_tfm_servernumber = "4"
+        seckey_tfm_servernumber = 4
         SelectedGameName = tfm4name.Text
         SelectedSwfPath = svr_uf_4
         refresh_tfm_servers()
     End Sub
     Private Sub tfm5_on_click(sender As Object, e As EventArgs) Handles Game5Panel.Click, tfm5domain.Click, tfm5image.Click, tfm5name.Click
-        seckey_tfm_servernumber = "5"
+        seckey_tfm_servernumber = 5
         SelectedGameName = tfm5name.Text
         SelectedSwfPath = svr_uf_5
         refresh_tfm_servers()
     End Sub
     Private Sub tfm6_on_click(sender As Object, e As EventArgs) Handles Game6Panel.Click, tfm6domain.Click, tfm6image.Click, tfm6name.Click
-        seckey_tfm_servernumber = "6"
+        seckey_tfm_servernumber = 6
         SelectedGameName = tfm6name.Text
         SelectedSwfPath = svr_uf_6
         refresh_tfm_servers()
     End Sub
     Private Sub tfm7_on_click(sender As Object, e As EventArgs) Handles Game7Panel.Click, tfm7domain.Click, tfm7image.Click, tfm7name.Click
-        seckey_tfm_servernumber = "7"
+        seckey_tfm_servernumber = 7
         SelectedGameName = tfm7name.Text
         SelectedSwfPath = svr_uf_7
         refresh_tfm_servers()
     End Sub
     Private Sub tfm8_on_click(sender As Object, e As EventArgs) Handles Game8Panel.Click, tfm8domain.Click, tfm8image.Click, tfm8name.Click
-        seckey_tfm_servernumber = "8"
+        seckey_tfm_servernumber = 8
         SelectedGameName = tfm8name.Text
         SelectedSwfPath = svr_uf_8
         refresh_tfm_servers()
